@@ -77,33 +77,18 @@ Public Class Form1
             End If
             OldbtnSingn = btnSingnVal
             Subtotal = 0
+            CommaON = False
             btnSingnFrg = True
 
         Else
             Select Case btnSingnVal
-                Case Is = "+"
-                    '//「+」押下時
-                    Label1.Text = (Total + Subtotal).ToString()
-
-                Case Is = "-"
-                    '//「-」押下時
-                    Label1.Text = (Total - Subtotal).ToString()
-
-
-                Case Is = "×"
-                    '//「*」押下時
-                    Label1.Text = (Total * Subtotal).ToString()
-
-                Case Is = "÷"
-                    '//「/」押下時
-                    Label1.Text = (Total / Subtotal).ToString()
-
                 Case Is = "C"
                     '//「C」押下時
                 Case Is = "CE"
                     '//「CE」押下時
 
-                Case Is = "="
+                Case Is = "+", Is = "-", Is = "×", Is = "÷", Is = "="
+                    ' An operator, like =, completes the pending operation.
                     Select Case OldbtnSingn
                         Case Is = "+"
                             '//「+」押下時

@@ -20,4 +20,19 @@ Public Class Form1Tests
         Assert.Equal("0.5", Press("0 0 . . 5"))
         Assert.Equal("0.5", Press(". 5"))
     End Sub
+
+    <Fact>
+    Public Sub OperatorsCompleteThePendingOperation()
+        Assert.Equal("20", Press("2 + 3 × 4 ="))
+        Assert.Equal("3", Press("5 - 3 + 1 ="))
+        Assert.Equal("12", Press("8 ÷ 2 × 3 ="))
+        Assert.Equal("7", Press("5 + 2 -"))
+        Assert.Equal("10", Press("5 + × 2 ="))
+        Assert.Equal("8", Press("5 + 3 = ="))
+    End Sub
+
+    <Fact>
+    Public Sub SecondNumberTakesADecimalPoint()
+        Assert.Equal("3.75", Press("1 . 5 × 2 . 5 ="))
+    End Sub
 End Class
