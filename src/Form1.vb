@@ -65,7 +65,7 @@ Public Class Form1
 
         ' A result is held and nothing has been typed since, so the operator only replaces the
         ' pending one.
-        If (Total <> 0 And Subtotal = 0) Then
+        If (Total <> 0 And Subtotal = 0 And btnSingnVal <> "C" And btnSingnVal <> "CE") Then
             OldbtnSingn = btnSingnVal
             Exit Sub
 
@@ -84,8 +84,30 @@ Public Class Form1
             Select Case btnSingnVal
                 Case Is = "C"
                     '//「C」押下時
+                    ' What follows this Select forgets the held value, the entry and the operator.
+                    Label1.Text = "0"
                 Case Is = "CE"
                     '//「CE」押下時
+                    Label1.Text = "0"
+                    Subtotal = 0
+                    CommaON = False
+                    Exit Sub
+
+                Case Is = "%"
+                    '//「%」押下時
+                    Select Case OldbtnSingn
+                        Case Is = "+"
+                            Label1.Text = (Total + Total * Subtotal / 100).ToString()
+
+                        Case Is = "-"
+                            Label1.Text = (Total - Total * Subtotal / 100).ToString()
+
+                        Case Is = "×"
+                            Label1.Text = (Total * Subtotal / 100).ToString()
+
+                        Case Is = "÷"
+                            Label1.Text = (Total / Subtotal * 100).ToString()
+                    End Select
 
                 Case Is = "+", Is = "-", Is = "×", Is = "÷", Is = "="
                     ' An operator, like =, completes the pending operation.

@@ -35,4 +35,29 @@ Public Class Form1Tests
     Public Sub SecondNumberTakesADecimalPoint()
         Assert.Equal("3.75", Press("1 . 5 × 2 . 5 ="))
     End Sub
+    <Fact>
+    Public Sub CClearsAll()
+        Assert.Equal("0", Press("5 + 3 = C"))
+        Assert.Equal("6", Press("5 + 3 = C 2 × 3 ="))
+        Assert.Equal("2", Press("5 + C 2 ="))
+        Assert.Equal("0.5", Press("1 . 5 C . 5"))
+    End Sub
+
+    <Fact>
+    Public Sub CEClearsTheEntryOnly()
+        Assert.Equal("0", Press("5 + 3 CE"))
+        Assert.Equal("9", Press("5 + 3 CE 4 ="))
+        Assert.Equal("9", Press("5 + CE 4 ="))
+        Assert.Equal("2.5", Press("1 . 5 CE 2 . 5"))
+    End Sub
+
+    <Fact>
+    Public Sub PercentCompletesThePendingOperation()
+        Assert.Equal("20", Press("2 0 0 × 1 0 %"))
+        Assert.Equal("2000", Press("2 0 0 ÷ 1 0 %"))
+        Assert.Equal("220", Press("2 0 0 + 1 0 %"))
+        Assert.Equal("180", Press("2 0 0 - 1 0 %"))
+        Assert.Equal("25", Press("2 0 0 × 1 0 % + 5 ="))
+        Assert.Equal("5", Press("5 %"))
+    End Sub
 End Class
