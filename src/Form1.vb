@@ -65,7 +65,7 @@ Public Class Form1
 
         ' A result is held and nothing has been typed since, so the operator only replaces the
         ' pending one.
-        If (Total <> 0 And Subtotal = 0 And btnSingnVal <> "C" And btnSingnVal <> "CE") Then
+        If (Total <> 0 And btnSingnFrg = True And btnSingnVal <> "C" And btnSingnVal <> "CE") Then
             OldbtnSingn = btnSingnVal
             Exit Sub
 

@@ -29,6 +29,7 @@ Public Class Form1Tests
         Assert.Equal("7", Press("5 + 2 -"))
         Assert.Equal("10", Press("5 + × 2 ="))
         Assert.Equal("8", Press("5 + 3 = ="))
+        Assert.Equal("2", Press("5 × 0 = + 2 ="))
     End Sub
 
     <Fact>
