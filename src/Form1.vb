@@ -7,8 +7,8 @@ Public Class Form1
     Dim CommaON As Boolean = False      '//小数点を使用したかを表すフラグ
     Dim Subtotal As Double = 0          '小計
     Dim Total As Double = 0          '//計算結果
-    Dim btnSingnFrg As Boolean      '// 符号フラグ
-    Dim OldbtnSingn As String       '// 符号
+    Dim btnSignFlg As Boolean      '// 符号フラグ
+    Dim OldbtnSign As String       '// 符号
 
     ''' <summary>
     ''' 数値ボタン処理(0~9,.)
@@ -27,11 +27,11 @@ Public Class Form1
             ' display or a second decimal point.
             Exit Sub
             '//ラベルの内容が0の場合又は符号押下後場合###############################################
-        ElseIf (Label1.Text = "0" Or btnSingnFrg = True) Then
+        ElseIf (Label1.Text = "0" Or btnSignFlg = True) Then
             ' Starts a new entry instead of appending to "0" or to the result shown after an
             ' operator.
             Label1.Text = ""
-            btnSingnFrg = False
+            btnSignFlg = False
         End If
 
         Label1.Text = Label1.Text + btnNumVal
@@ -61,27 +61,27 @@ Public Class Form1
         '*機能　：計算
         '*****************************************************************************************/
         ''符号の前に計算されていない数値が有る場合符号のみだけが先に押された場合判定
-        Dim btnSingnVal As String = CType(sender, Button).Text
+        Dim btnSignVal As String = CType(sender, Button).Text
 
         ' A result is held and nothing has been typed since, so the operator only replaces the
         ' pending one.
-        If (Total <> 0 And btnSingnFrg = True And btnSingnVal <> "C" And btnSingnVal <> "CE") Then
-            OldbtnSingn = btnSingnVal
+        If (Total <> 0 And btnSignFlg = True And btnSignVal <> "C" And btnSignVal <> "CE") Then
+            OldbtnSign = btnSignVal
             Exit Sub
 
-        ElseIf ((btnSingnVal = "-" Or btnSingnVal = "×" Or btnSingnVal = "÷") And Total = 0) Then
+        ElseIf ((btnSignVal = "-" Or btnSignVal = "×" Or btnSignVal = "÷") And Total = 0) Then
             ' The first -, × or ÷ after a number keeps that number as the left operand rather
             ' than applying it to 0. + needs no such step, since 0 + 5 is 5.
             If (Total = 0 And Subtotal <> 0) Then
                 Total = Subtotal
             End If
-            OldbtnSingn = btnSingnVal
+            OldbtnSign = btnSignVal
             Subtotal = 0
             CommaON = False
-            btnSingnFrg = True
+            btnSignFlg = True
 
         Else
-            Select Case btnSingnVal
+            Select Case btnSignVal
                 Case Is = "C"
                     '//「C」押下時
                     ' What follows this Select forgets the held value, the entry and the operator.
@@ -95,7 +95,7 @@ Public Class Form1
 
                 Case Is = "%"
                     '//「%」押下時
-                    Select Case OldbtnSingn
+                    Select Case OldbtnSign
                         Case Is = "+"
                             Label1.Text = (Total + Total * Subtotal / 100).ToString()
 
@@ -111,7 +111,7 @@ Public Class Form1
 
                 Case Is = "+", Is = "-", Is = "×", Is = "÷", Is = "="
                     ' An operator, like =, completes the pending operation.
-                    Select Case OldbtnSingn
+                    Select Case OldbtnSign
                         Case Is = "+"
                             '//「+」押下時
                             Label1.Text = (Total + Subtotal).ToString()
@@ -135,8 +135,8 @@ Public Class Form1
             Total = Double.Parse(Label1.Text)
             CommaON = False
             Subtotal = 0
-            btnSingnFrg = True
-            OldbtnSingn = btnSingnVal
+            btnSignFlg = True
+            OldbtnSign = btnSignVal
         End If
     End Sub
 
