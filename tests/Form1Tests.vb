@@ -36,6 +36,7 @@ Public Class Form1Tests
     Public Sub SecondNumberTakesADecimalPoint()
         Assert.Equal("3.75", Press("1 . 5 × 2 . 5 ="))
     End Sub
+
     <Fact>
     Public Sub CClearsAll()
         Assert.Equal("0", Press("5 + 3 = C"))
